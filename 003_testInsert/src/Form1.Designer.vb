@@ -84,6 +84,7 @@ Partial Class Form1
         '
         'DataGridView1
         '
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.AutoGenerateColumns = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DIdno, Me.DDriveNoDataGridViewTextBoxColumn, Me.DDateContDataGridViewTextBoxColumn, Me.DAmtContDataGridViewTextBoxColumn})
