@@ -22,7 +22,8 @@ Partial Public Class DonorDBDataSet
         Dim drive As New Global.System.Data.DataTable("Drive")
         drive.Columns.Add("DDriveNo", GetType(String))
         drive.Columns.Add("DIdno", GetType(String))
-        drive.Columns.Add("DDateCont", GetType(Date))
+        'The date picker bound to it can show no null: a new Drive row starts dated today.
+        drive.Columns.Add("DDateCont", GetType(Date)).DefaultValue = Date.Today
         Me.Tables.Add(drive)
         Me.Tables.Add(New DonationDataTable())
     End Sub

@@ -4,4 +4,12 @@ Public Class Form1
         Me.DriveTableAdapter.Fill(Me.DonorDBDataSet.Drive)
 
     End Sub
+
+    Private Sub BindingNavigatorPositionItem_KeyDown(sender As Object, e As KeyEventArgs) Handles BindingNavigatorPositionItem.KeyDown
+        ' Mono's BindingNavigator ignores a typed position; Enter moves to it, as the navigator does on .NET.
+        Dim position As Integer
+        If e.KeyCode = Keys.Enter AndAlso Integer.TryParse(Me.BindingNavigatorPositionItem.Text, position) Then
+            Me.DriveBindingSource.Position = position - 1
+        End If
+    End Sub
 End Class
