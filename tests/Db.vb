@@ -38,7 +38,7 @@ Friend Module Db
     End Function
 
     'Clicks and closes the message box that the click shows, returning its text ("" where none shows).
-    Friend Function ClickForMessage(button As Button) As String
+    Friend Function ClickForMessage(click As Action) As String
         Dim text = ""
         Using timer As New Timer With {.Interval = 50}
             AddHandler timer.Tick,
@@ -52,7 +52,7 @@ Friend Module Db
                     Next
                 End Sub
             timer.Start()
-            button.PerformClick()
+            click()
         End Using
         Return text
     End Function

@@ -57,4 +57,17 @@ Public Class FilterTestTests
             Assert.Contains("T2", Db.Column(form.DataGridView1, "DIdnoDataGridViewTextBoxColumn"))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub AQueryThatFailsShowsItsMessageAndTheWindowStaysOpen()
+        Using form = Db.Open(New filterTest.Form1())
+            Db.Run(Db.DonorDB, "ALTER TABLE donor RENAME TO donor_away")
+            Try
+                Assert.Contains("""donor"" does not exist", Db.ClickForMessage(AddressOf form.ZipToolStripButton.PerformClick))
+            Finally
+                Db.Run(Db.DonorDB, "ALTER TABLE donor_away RENAME TO donor")
+            End Try
+            Assert.True(form.Visible)
+        End Using
+    End Sub
 End Class

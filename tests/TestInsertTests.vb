@@ -34,7 +34,7 @@ Public Class TestInsertTests
     Public Sub InsertAddsTheTypedDonationAndTheGridShowsIt()
         Using form = Db.Open(New testInsert.Form1())
             Type(form, "2024-03-05", "12.34")
-            Assert.Equal("", Db.ClickForMessage(form.btnInsert))
+            Assert.Equal("", Db.ClickForMessage(AddressOf form.btnInsert.PerformClick))
             Assert.Equal(12.34D, Db.Run(Db.DonorDB, "SELECT damtcont FROM donation WHERE didno = @p0 AND ddriveno = @p1 AND ddatecont = @p2", "T2", "D2", New Date(2024, 3, 5)))
             Assert.Contains("T2", Db.Column(form.DataGridView1, "DIdno"))
         End Using
@@ -45,7 +45,7 @@ Public Class TestInsertTests
         Using form = Db.Open(New testInsert.Form1())
             Dim before = DonationCount()
             Type(form, "not a date", "12.34")
-            Assert.Equal("Problem", Db.ClickForMessage(form.btnInsert))
+            Assert.Equal("Problem", Db.ClickForMessage(AddressOf form.btnInsert.PerformClick))
             Assert.Equal(before, DonationCount())
         End Using
     End Sub
