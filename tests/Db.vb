@@ -37,7 +37,8 @@ Friend Module Db
         Return form
     End Function
 
-    'Clicks and closes the message box that the click shows, returning its text ("" where none shows).
+    'Clicks and closes the message box that the click shows, returning its text ("" where none shows);
+    'Mono's message box keeps its text in the internal property UIAMessage.
     Friend Function ClickForMessage(click As Action) As String
         Dim text = ""
         Using timer As New Timer With {.Interval = 50}
