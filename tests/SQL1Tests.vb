@@ -50,8 +50,9 @@ Public Class SQL1Tests
 
             form.BindingNavigatorAddNewItem.PerformClick()
             Assert.Equal("of " & (last + 2), form.BindingNavigatorCountItem.Text)
-            form.BindingNavigatorMoveLastItem.PerformClick()
+            Assert.Equal(CStr(last + 2), form.BindingNavigatorPositionItem.Text)
             Assert.Equal({"", ""}, {form.DDriveNoTextBox.Text, form.DIdnoTextBox.Text})
+            Assert.Equal(Date.Today, form.DDateContDateTimePicker.Value.Date)
             form.BindingNavigatorDeleteItem.PerformClick()
             form.BindingNavigatorDeleteItem.PerformClick()
             Assert.Equal("of " & last, form.BindingNavigatorCountItem.Text)

@@ -12,4 +12,11 @@ Public Class Form1
             Me.DriveBindingSource.Position = position - 1
         End If
     End Sub
+
+    Private Sub DriveBindingSource_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles DriveBindingSource.ListChanged
+        ' Mono's BindingSource stays on the current row after Add new; this moves to the new row, as .NET does.
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(Me.DriveBindingSource(e.NewIndex), DataRowView).IsNew Then
+            Me.DriveBindingSource.Position = e.NewIndex
+        End If
+    End Sub
 End Class
