@@ -22,8 +22,9 @@ Partial Public Class DonorDBDataSet
         Dim drive As New Global.System.Data.DataTable("Drive")
         drive.Columns.Add("DDriveNo", GetType(String))
         drive.Columns.Add("DIdno", GetType(String))
-        'The date picker bound to it can show no null: a new Drive row starts dated today.
-        drive.Columns.Add("DDateCont", GetType(Date)).DefaultValue = Date.Today
+        'The date picker bound to it can show no null: a new Drive row starts dated the day it is made.
+        drive.Columns.Add("DDateCont", GetType(Date))
+        AddHandler drive.TableNewRow, Sub(sender, e) e.Row("DDateCont") = Date.Today
         Me.Tables.Add(drive)
         Me.Tables.Add(New DonationDataTable())
     End Sub
